@@ -27,10 +27,18 @@ Public Class Form1
         Dim ris As Bitmap
         If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             If Not OpenFileDialog1.FileName = Nothing Then
-                PictureBox1.Image = Image.FromFile(OpenFileDialog1.FileName)
+                ' Read from memory, so the file is not locked and the result can be saved over it.
+                PictureBox1.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(OpenFileDialog1.FileName)))
                 ' Order matters: Knopka2 reads the lists Knopka1 fills, and Knopka3 reads ListBox3
                 ' and the ris field.
                 Knopka1()
+                ' Each character, marker included, takes 8 pixels.
+                If ListBox1.Items.Count * 8 > ListBox2.Items.Count Then
+                    MsgBox("Матн барои ин расм дароз аст.", MsgBoxStyle.OkOnly, "")
+                    ProgressBar1.Visible = False
+                    Me.Cursor = Cursors.Default
+                    Exit Sub
+                End If
                 Knopka2()
                 Knopka3()
                 If MsgBox("Барои махфигардонии матн дар расм, ҷой ва номи расмро муайян кунед.", MsgBoxStyle.OkOnly, "") = MsgBoxResult.Ok Then
@@ -62,9 +70,11 @@ Public Class Form1
         ProgressBar1.Value = Tik
         ' The text is drawn straight onto the bar and is lost when the bar repaints.
         Dim myGraphics As Graphics = ProgressBar1.CreateGraphics
-        myGraphics.DrawString(myString, _
-        New System.Drawing.Font("Palatino Linotype", _
-        10, FontStyle.Regular), New Drawing.SolidBrush(Color.Blue), 90, 4)
+        Dim myFont As New System.Drawing.Font("Palatino Linotype", _
+        10, FontStyle.Regular), myBrush As New Drawing.SolidBrush(Color.Blue)
+        myGraphics.DrawString(myString, myFont, myBrush, 90, 4)
+        myFont.Dispose()
+        myBrush.Dispose()
         myGraphics.Dispose()
     End Sub
     ''' <summary>
@@ -83,8 +93,8 @@ Public Class Form1
             For y As Integer = 0 To ris.Height - 1
                 t(x, y) = ris.GetPixel(x, y)
                 Dim te As String = ""
-                ' For an opaque pixel Name is eight lowercase hex digits (alpha, red, green,
-                ' blue), so te holds 32 bits and its last bit is the lowest bit of blue.
+                ' Name is lowercase hex (alpha, red, green, blue) without leading zeros, so te is
+                ' padded to 32 bits below; its last bit is the lowest bit of blue.
                 For i As Integer = 1 To Len(t(x, y).Name)
                     Select Case Mid(t(x, y).Name, i, 1)
                         Case "1" : te += "0001"
@@ -105,6 +115,7 @@ Public Class Form1
                         Case "f" : te += "1111"
                     End Select
                 Next i
+                te = te.PadLeft(32, "0")
                 ListBox2.Items.Add(te)
                 Tik += 1
                 UpdateLabel()
@@ -153,8 +164,8 @@ Public Class Form1
         For j As Integer = 0 To ListBox1.Items.Count - 1
             For i As Integer = 1 To 8
                 ' Keeps the first 31 bits and swaps in one message bit, so only the lowest blue
-                ' bit changes: ff102030 with bit 1 becomes ff102031. The picture needs 8 pixels
-                ' per character, marker included, or ListBox2 is indexed past its end.
+                ' bit changes: ff102030 with bit 1 becomes ff102031. Button4_Click has checked that
+                ' the picture has 8 pixels per character, marker included.
                 Dim s As String = Microsoft.VisualBasic.Left(ListBox2.Items.Item(br), 31) + Mid(ListBox1.Items.Item(j), i, 1)
                 ListBox3.Items.Add(s)
                 br += 1
@@ -237,7 +248,7 @@ Public Class Form1
         ProgressBar2.Value = 0
         If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             If Not OpenFileDialog1.FileName = Nothing Then
-                PictureBox1.Image = Image.FromFile(OpenFileDialog1.FileName)
+                PictureBox1.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(OpenFileDialog1.FileName)))
                 Knopka4()
             End If
             ProgressBar2.Visible = False

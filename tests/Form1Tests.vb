@@ -30,6 +30,8 @@ Public Class Form1Tests
     <Fact>
     Public Sub HideChangesOnlyTheLowestBlueBit()
         Dim original = Picture()
+        ' Alpha below 16 gives a Name of only 7 hex digits.
+        original.SetPixel(0, 1, Color.FromArgb(10, 51, 51, 51))
         Dim result As Bitmap = Hide("Salom", original).PictureBox2.Image
         Assert.Equal(original.Size, result.Size)
         Dim changed = 0
