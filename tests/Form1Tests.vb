@@ -53,7 +53,7 @@ Public Class Form1Tests
         Dim copy As New Bitmap(hidden.PictureBox2.Image, hidden.PictureBox2.Size.Width, hidden.PictureBox2.Size.Height)
         copy.Save(path)
         Dim form As New Form1()
-        form.PictureBox1.Image = Image.FromFile(path)
+        form.PictureBox1.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(path)))
         Run(form, "Knopka4")
         ' The picture holds more pixels than the message needs: the "~*" marker ends the reading.
         Assert.Equal("Salom", form.TextBox2.Text)
